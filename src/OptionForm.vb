@@ -18,6 +18,7 @@ Public Class OptionForm
         ' ShowDialog blocks this window until the updates window closes.
         Dim updateDialog As New UpdateForm()
         updateDialog.ShowDialog()
+        updateDialog.Dispose()
 
     End Sub
 
@@ -25,5 +26,6 @@ Public Class OptionForm
 
         Dim aboutForm As New propos()
         aboutForm.ShowDialog()
+        aboutForm.Dispose()
     End Sub
 End Class

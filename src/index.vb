@@ -151,6 +151,7 @@ Public Class index
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim ab As New ListenAolRadioForm
         ab.ShowDialog()
+        ab.Dispose()
     End Sub
 
     ''' <summary>
@@ -183,6 +184,7 @@ Public Class index
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim op As New OptionForm
         op.ShowDialog()
+        op.Dispose()
     End Sub
 
     ''' <summary>
@@ -209,5 +211,6 @@ Public Class index
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim music As New music
         music.ShowDialog()
+        music.Dispose()
     End Sub
 End Class
